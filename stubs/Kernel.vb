@@ -71,7 +71,10 @@ Namespace Solomon.Kernel
 
 		''' <summary>Binds each control of the form being loaded whose FieldName names a registered buffer.</summary>
 		Public Sub ScreenInit()
-			Bind(Application.OpenForms(Application.OpenForms.Count - 1))
+			Dim screen = Application.OpenForms(Application.OpenForms.Count - 1)
+			Bind(screen)
+			' A key field that refuses a blank value doesn't keep the screen from closing.
+			AddHandler screen.FormClosing, Sub(sender, e) e.Cancel = False
 			Display()
 		End Sub
 
