@@ -64,7 +64,6 @@ Namespace Microsoft.Dynamics.SL.Controls
 
 		Public Sub New()
 			AllowUserToAddRows = False
-			[ReadOnly] = True
 		End Sub
 
 		Public Sub SetSLDBNav(ctl As Control, nav As String)

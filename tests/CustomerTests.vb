@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Solomon.Kernel
 
 Public Class CustomerTests
