@@ -39,11 +39,16 @@ Public Class Form1Tests
 		Application.DoEvents()
 	End Sub
 
+	''' <summary>Customer ID, Name, Credit Limit and Balance as the screen shows them.</summary>
+	Private Shared Function Shown(form As Form1) As String()
+		Return {form.cCustid.Text, form.cCustName.Text, form.cCreditlimit.Text, form.cBalances.Text}
+	End Function
+
 	<Fact>
 	Public Sub OpeningShowsFirstRowAndLoadsEveryRowInTheGrid()
 		Open(TwoRows, Sub(form)
 			Assert.Equal({"C001", "Acme Ltd", CStr(5000.0), CStr(1200.5)},
-				{form.cCustid.Text, form.cCustName.Text, form.cCreditlimit.Text, form.cBalances.Text})
+				Shown(form))
 			Assert.Same(form.cCustid, form.ActiveControl)
 			Assert.Equal(0, VBTools.ButtonStates)
 			Assert.Equal(2, form.DslGrid1.Rows.Count)
@@ -92,7 +97,7 @@ Public Class Form1Tests
 		Open(TwoRows, Sub(form)
 			EnterCustomerId(form, "C002")
 			Assert.Equal({"C002", "Beta Co", CStr(800.0), CStr(750.25)},
-				{form.cCustid.Text, form.cCustName.Text, form.cCreditlimit.Text, form.cBalances.Text})
+				Shown(form))
 		End Sub)
 	End Sub
 
@@ -101,7 +106,7 @@ Public Class Form1Tests
 		Open(TwoRows, Sub(form)
 			EnterCustomerId(form, "ZZ")
 			Assert.Equal({"ZZ", "", CStr(0.0), CStr(0.0)},
-				{form.cCustid.Text, form.cCustName.Text, form.cCreditlimit.Text, form.cBalances.Text})
+				Shown(form))
 			Assert.Equal(2, form.DslGrid1.Rows.Count)
 			EnterCustomerId(form, "")
 			Assert.Same(form.cCustid, form.ActiveControl)
