@@ -58,7 +58,7 @@ Partial Friend Class Form1
 
 
 	End Sub
-	Private Sub Form1_Shown2(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+	Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 		' The message is sent only when running on an application server.
 		If VBTools.IS_AppServer Then
 			Dim nID As Integer = 37396
