@@ -61,9 +61,7 @@ Partial Friend Class Form1
 	Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 		' The message is sent only when running on an application server.
 		If VBTools.IS_AppServer Then
-			Dim nID As Integer = 37396
-
-			Call VBTools.SendMessage_to_SWim(Me.Handle, nID, 0, 0)
+			Call VBTools.SendMessage_to_SWim(Me.Handle, 37396, 0, 0)
 		End If
 
 		DynamicsSLTemplateDialog.Application_Levels = Update1.Levels
